@@ -48,12 +48,15 @@ Public Class Form1
                 'split into chunks
             ElseIf rbChunks.Checked Then
                 Dim totalChunk As Integer = Convert.ToInt32(numChunks.Value)
-                ' Ceiling spreads any remainder: 10 characters into 3 chunks gives size 4 and
-                ' pieces 4, 4, 2. It can give fewer pieces than asked: 10 into 6 gives size 2 and
-                ' five pieces.
-                Dim chunkSize As Integer = CInt(Math.Ceiling(inputText.Length / totalChunk))
-                For startIndex = 0 To inputText.Length - 1 Step chunkSize
-                    splitString.Add(inputText.Substring(startIndex, Math.Min(chunkSize, inputText.Length - startIndex)))
+                ' The remainder goes one character each to the first pieces, so sizes differ by at
+                ' most one: 10 characters into 3 chunks gives 4, 3, 3, and into 6 gives 2, 2, 2, 2,
+                ' 1, 1. Fewer characters than chunks gives one piece per character.
+                Dim chunkSize As Integer = inputText.Length \ totalChunk
+                Dim startIndex As Integer = 0
+                For i = 0 To Math.Min(totalChunk, inputText.Length) - 1
+                    Dim size As Integer = chunkSize + If(i < inputText.Length Mod totalChunk, 1, 0)
+                    splitString.Add(inputText.Substring(startIndex, size))
+                    startIndex += size
                 Next
             End If
 
